@@ -1,0 +1,52 @@
+Public Class Main
+
+    Private Sub ListingBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListingBindingNavigatorSaveItem.Click
+        ' Validate commits the value still in the focused control; without it, the last edit can
+        ' miss the save.
+        Me.Validate()
+        Me.ListingBindingSource.EndEdit()
+        Me.ListingTableAdapter.Update(Me.CarTrackerDataSet.Listing)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Lookup tables load before Listing so the bound combo boxes already hold their items when
+        ' listing rows arrive.
+        Me.CarTypeTableAdapter.Fill(Me.CarTrackerDataSet.CarType)
+        Me.MakeTableAdapter.Fill(Me.CarTrackerDataSet.Make)
+        Me.ColorTableAdapter.Fill(Me.CarTrackerDataSet.Color)
+        Me.ListingTableAdapter.Fill(Me.CarTrackerDataSet.Listing)
+
+
+    End Sub
+
+    Private Sub FillByColorNameToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FillByColorNameToolStripButton.Click
+        Try
+            ' ClearBeforeFill is set, so this replaces the loaded rows and drops unsaved edits;
+            ' errors only show a message.
+            Me.ListingTableAdapter.FillByColorName(Me.CarTrackerDataSet.Listing, Me.ColornameToolStripTextBox.Text)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    
+    Private Sub FillByCarTypeNameToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FillByCarTypeNameToolStripButton.Click
+        Try
+            Me.ListingTableAdapter.FillByCarTypeName(Me.CarTrackerDataSet.Listing, Me.CartypenameToolStripTextBox.Text)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub FillByMakeNameToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FillByMakeNameToolStripButton.Click
+        Try
+            Me.ListingTableAdapter.FillByMakeName(Me.CarTrackerDataSet.Listing, Me.MakenameToolStripTextBox.Text)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
+
+    End Sub
+End Class
