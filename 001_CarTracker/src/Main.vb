@@ -9,6 +9,13 @@ Public Class Main
 
     End Sub
 
+    Private Sub ListingBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ListingBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves the position where it was; show the new row, as .NET does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.ListingBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Lookup tables load before Listing so the bound combo boxes already hold their items when
         ' listing rows arrive.
