@@ -9,6 +9,16 @@ Public Class Main
 
     End Sub
 
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono lays a ToolStripTextBox out with no width and does not move tool strips that no longer
+        ' fit their row: give the filter boxes the designer's width and place the strips anew.
+        For Each box As System.Windows.Forms.ToolStripTextBox In New System.Windows.Forms.ToolStripTextBox() {Me.ColornameToolStripTextBox, Me.CartypenameToolStripTextBox, Me.MakenameToolStripTextBox}
+            box.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
+        Next
+        Me.FillByColorNameToolStrip.Location = New System.Drawing.Point(3, 50)
+        Me.FillByMakeNameToolStrip.Location = New System.Drawing.Point(390, 25)
+    End Sub
+
     Private Sub ListingBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ListingBindingSource.ListChanged
         ' Mono's BindingSource.AddNew leaves the position where it was; show the new row, as .NET does.
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
