@@ -1,4 +1,4 @@
-Namespace MyLibrary
+Namespace Global.MyLibrary
 
     ''' <summary>
     ''' The helpers that TestApplication's button tries out.

@@ -37,10 +37,6 @@ Public Class TdsServer
         acceptor.Start()
     End Sub
 
-    Public Sub [Stop]()
-        _listener.Stop()
-    End Sub
-
     Private Sub RunNonQuery(ByVal sql As String)
         Using command As New SqliteCommand(sql, _database)
             command.ExecuteNonQuery()
@@ -56,8 +52,7 @@ Public Class TdsServer
                 session.Start()
             Loop
         Catch ex As SocketException
-            ' The listener was stopped.
-        Catch ex As ObjectDisposedException
+            ' The listener was closed.
         End Try
     End Sub
 
@@ -79,7 +74,12 @@ Public Class TdsServer
                             Dim start As Integer = BitConverter.ToInt32(message, 0)
                             Execute(Encoding.Unicode.GetString(message, start, message.Length - start), New Dictionary(Of String, Object), False, reply)
                         Case &H3 ' RPC
-                            ExecuteRpc(message, reply)
+                            Try
+                                ExecuteRpc(message, reply)
+                            Catch ex As NotSupportedException
+                                reply.WriteError(ex.Message)
+                                reply.WriteDone(&HFE, &H2, 0, 0)
+                            End Try
                         Case &H6 ' attention
                             reply.WriteDone(&HFD, &H20, 0, 0)
                         Case Else ' transaction manager and the rest: nothing to do
@@ -191,65 +191,28 @@ Public Class TdsServer
         Execute(CStr(values(0).Value), parameters, True, reply)
     End Sub
 
+    ' The parameter types that the adapters send: int, smallint, bit, money, datetime and
+    ' nvarchar, each of them possibly NULL.
     Private Shared Function ReadParameterValue(ByVal reader As BinaryReader) As Object
         Dim type As Byte = reader.ReadByte()
+        If type = &HE7 Then ' nvarchar: maximum length, collation, then length (&HFFFF: NULL) and text
+            reader.ReadBytes(7)
+            Dim size As Integer = reader.ReadUInt16()
+            Return If(size = &HFFFF, DBNull.Value, CObj(Encoding.Unicode.GetString(reader.ReadBytes(size))))
+        End If
+        If Array.IndexOf(New Byte() {&H26, &H68, &H6E, &H6F}, type) < 0 Then Throw New NotSupportedException("parameter type 0x" & type.ToString("X2"))
+        reader.ReadByte() ' maximum length
+        Dim data() As Byte = reader.ReadBytes(reader.ReadByte())
+        If data.Length = 0 Then Return DBNull.Value
         Select Case type
-            Case &H26, &H68, &H6E, &H6F, &H6D ' intn, bitn, moneyn, datetimn, fltn
-                reader.ReadByte()
-                Dim length As Integer = reader.ReadByte()
-                If length = 0 Then Return DBNull.Value
-                Dim data() As Byte = reader.ReadBytes(length)
-                Select Case type
-                    Case &H26
-                        If length = 1 Then Return CLng(data(0))
-                        If length = 2 Then Return CLng(BitConverter.ToInt16(data, 0))
-                        If length = 4 Then Return CLng(BitConverter.ToInt32(data, 0))
-                        Return BitConverter.ToInt64(data, 0)
-                    Case &H68
-                        Return data(0) <> 0
-                    Case &H6E
-                        If length = 4 Then Return BitConverter.ToInt32(data, 0) / 10000D
-                        Return ((CLng(BitConverter.ToInt32(data, 0)) << 32) Or BitConverter.ToUInt32(data, 4)) / 10000D
-                    Case &H6F
-                        If length = 4 Then Return BaseDate.AddDays(BitConverter.ToUInt16(data, 0)).AddMinutes(BitConverter.ToUInt16(data, 2))
-                        Return BaseDate.AddDays(BitConverter.ToInt32(data, 0)).AddMilliseconds(BitConverter.ToUInt32(data, 4) * 10.0 / 3.0)
-                    Case Else
-                        If length = 4 Then Return CDbl(BitConverter.ToSingle(data, 0))
-                        Return BitConverter.ToDouble(data, 0)
-                End Select
-            Case &H6A, &H6C ' decimal, numeric
-                reader.ReadBytes(2)
-                Dim scale As Byte = reader.ReadByte()
-                Dim length As Integer = reader.ReadByte()
-                If length = 0 Then Return DBNull.Value
-                Dim positive As Boolean = reader.ReadByte() = 1
-                Dim parts(3) As Integer
-                For i As Integer = 0 To (length - 1) \ 4 - 1
-                    parts(i) = reader.ReadInt32()
-                Next
-                Return New Decimal(parts(0), parts(1), parts(2), Not positive, scale)
-            Case &HE7, &HA7, &HEF, &HAF ' nvarchar, varchar, nchar, char
-                Dim maxLength As Integer = reader.ReadUInt16()
-                reader.ReadBytes(5) ' collation
-                Dim text() As Byte
-                If maxLength = &HFFFF Then
-                    If reader.ReadUInt64() = &HFFFFFFFFFFFFFFFFUL Then Return DBNull.Value
-                    Dim chunks As New MemoryStream
-                    Dim chunk As Integer = reader.ReadInt32()
-                    While chunk > 0
-                        chunks.Write(reader.ReadBytes(chunk), 0, chunk)
-                        chunk = reader.ReadInt32()
-                    End While
-                    text = chunks.ToArray()
-                Else
-                    Dim length As Integer = reader.ReadUInt16()
-                    If length = &HFFFF Then Return DBNull.Value
-                    text = reader.ReadBytes(length)
-                End If
-                If type = &HE7 OrElse type = &HEF Then Return Encoding.Unicode.GetString(text)
-                Return Encoding.Default.GetString(text)
-            Case Else
-                Throw New NotSupportedException("parameter type 0x" & type.ToString("X2"))
+            Case &H26 ' int or smallint
+                Return If(data.Length = 2, BitConverter.ToInt16(data, 0), BitConverter.ToInt32(data, 0))
+            Case &H68 ' bit
+                Return data(0) <> 0
+            Case &H6E ' money: the high, then the low half of the amount in ten-thousandths
+                Return ((CLng(BitConverter.ToInt32(data, 0)) << 32) Or BitConverter.ToUInt32(data, 4)) / 10000D
+            Case Else ' datetime: days since 1900-01-01, then three-hundredths of a second since midnight
+                Return BaseDate.AddDays(BitConverter.ToInt32(data, 0)).AddMilliseconds(BitConverter.ToUInt32(data, 4) * 10.0 / 3.0)
         End Select
     End Function
 
@@ -276,8 +239,6 @@ Public Class TdsServer
                                 Dim count As Integer = command.ExecuteNonQuery()
                                 Dim commandCode As Integer = If(verb = "INSERT", &HC3, If(verb = "UPDATE", &HC5, &HC4))
                                 reply.WriteDone(doneToken, &H11, commandCode, count)
-                            Case "SET", "USE"
-                                reply.WriteDone(doneToken, &H1, 0, 0)
                             Case Else
                                 command.ExecuteNonQuery()
                                 reply.WriteDone(doneToken, &H1, 0, 0)
@@ -345,21 +306,15 @@ Public Class TdsServer
             types(i) = declared.Groups(1).Value.ToLowerInvariant()
             sizes(i) = If(declared.Groups(2).Success, Math.Min(4000, Integer.Parse(declared.Groups(2).Value)), 4000)
             If types(i) = "integer" Then types(i) = "int"
-            If Array.IndexOf(New String() {"int", "smallint", "bit", "money", "datetime", "nvarchar", "bigint", "float"}, types(i)) < 0 Then
-                Dim column As Integer = i
-                Dim sample As Object = buffered.Select(Function(r) r(column)).FirstOrDefault(Function(v) Not IsDBNull(v))
-                types(i) = If(TypeOf sample Is Long, "bigint", If(TypeOf sample Is Double, "float", "nvarchar"))
-            End If
+            If Array.IndexOf(New String() {"int", "smallint", "bit", "money", "datetime"}, types(i)) < 0 Then types(i) = "nvarchar"
             reply.DWord(0)
             reply.Word(1) ' nullable
             Select Case types(i)
                 Case "int" : reply.Bytes(&H26, 4)
                 Case "smallint" : reply.Bytes(&H26, 2)
-                Case "bigint" : reply.Bytes(&H26, 8)
                 Case "bit" : reply.Bytes(&H68, 1)
                 Case "money" : reply.Bytes(&H6E, 8)
                 Case "datetime" : reply.Bytes(&H6F, 8)
-                Case "float" : reply.Bytes(&H6D, 8)
                 Case Else
                     reply.Bytes(&HE7)
                     reply.Word(sizes(i) * 2)
@@ -388,9 +343,6 @@ Public Class TdsServer
             Case "smallint"
                 reply.Bytes(2)
                 reply.Word(Convert.ToInt16(value) And &HFFFF)
-            Case "bigint"
-                reply.Bytes(8)
-                reply.Bytes(BitConverter.GetBytes(Convert.ToInt64(value)))
             Case "bit"
                 reply.Bytes(1, CByte(If(Convert.ToBoolean(value), 1, 0)))
             Case "money"
@@ -403,9 +355,6 @@ Public Class TdsServer
                 reply.Bytes(8)
                 reply.DWord((moment.Date - BaseDate).Days)
                 reply.DWord(CInt(Math.Round(moment.TimeOfDay.TotalMilliseconds * 0.3)))
-            Case "float"
-                reply.Bytes(8)
-                reply.Bytes(BitConverter.GetBytes(Convert.ToDouble(value)))
             Case Else
                 Dim text() As Byte = Encoding.Unicode.GetBytes(Convert.ToString(value, Globalization.CultureInfo.InvariantCulture))
                 reply.Word(text.Length)

@@ -1,4 +1,4 @@
-Imports Debugger.MyLibrary
+Imports MyLibrary
 
 ''' <summary>
 ''' Debugger's Test window and the library that its button calls, as TestApplication calls it.
