@@ -4,7 +4,7 @@
 ''' <summary>
 ''' Starts the SQL Server and weather-service stand-ins once for the whole run: the first on the
 ''' port that CarTracker's connection string names, the second on the endpoint that the weather
-''' library's setting is pointed at here, as a program's config file would.
+''' library's setting is pointed at here.
 ''' </summary>
 Friend NotInheritable Class StandIns
 
@@ -18,15 +18,9 @@ Friend NotInheritable Class StandIns
             Dim database As String = IO.Path.Combine(IO.Path.GetTempPath(), "CarTrackerTests-" & Guid.NewGuid().ToString("N") & ".db")
             Call New SqlServerStandIn.TdsServer(14330, database, IO.Path.Combine(folder, "CarTracker.sql")).Start()
             Call New WeatherServiceStandIn.WeatherServer(18085, IO.Path.Combine(folder, "weather.txt"), WeatherUserName, WeatherPassword).Start()
-            PointAtWeatherStandIn(GetType(Weather_Tracker.WeatherWebService.Service))
+            PointServiceAt(GetType(Weather_Tracker.WeatherWebService.Service), WeatherUrl)
             Return True
         End Function)
-
-    ' A test host reads no config file of its own, so the setting is set on My.MySettings.Default.
-    Friend Shared Sub PointAtWeatherStandIn(ByVal service As Type)
-        Dim settings As Configuration.ApplicationSettingsBase = CType(service.Assembly.GetType("Weather_Tracker.WeatherWebService.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
-        settings("Weather_Tracker_WeatherWebService_Service") = WeatherUrl
-    End Sub
 
     Friend Shared Sub Start()
         Dim unused As Boolean = Started.Value

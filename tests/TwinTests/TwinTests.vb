@@ -26,9 +26,7 @@ Public Class TwinTests
         Dim server As New WeatherServiceStandIn.WeatherServer(18086, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "weather.txt"), "weather", "forecast")
         server.Start()
         Try
-            ' A test host reads no config file of its own, so the setting is set on My.MySettings.Default.
-            Dim settings As Configuration.ApplicationSettingsBase = CType(GetType(Service).Assembly.GetType("Weather_Tracker.WeatherWebService.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
-            settings("Weather_Tracker_WeatherWebService_Service") = url
+            PointServiceAt(GetType(Service), url)
             Dim service As New Service With {.UserCredentialsValue = New UserCredentials With {.UserName = "weather", .Password = "forecast"}}
             Assert.Equal(url, service.Url)
             Assert.True(service.UseDefaultCredentials)
