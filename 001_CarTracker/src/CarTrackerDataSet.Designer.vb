@@ -1049,6 +1049,8 @@ Public Class CarTrackerDataSet
             MyBase.Columns.Add(Me.columnNotes)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnListingID}, true))
             Me.columnListingID.AutoIncrement = true
+            Me.columnListingID.AutoIncrementSeed = -1
+            Me.columnListingID.AutoIncrementStep = -1
             Me.columnListingID.AllowDBNull = false
             Me.columnListingID.ReadOnly = true
             Me.columnListingID.Unique = true

@@ -4,8 +4,13 @@ Public Class Main
         ' Validate commits the value still in the focused control; without it, the last edit can
         ' miss the save.
         Me.Validate()
-        Me.ListingBindingSource.EndEdit()
-        Me.ListingTableAdapter.Update(Me.CarTrackerDataSet.Listing)
+        Try
+            ' An error, such as a listing without a colour, is shown and the unsaved listings stay.
+            Me.ListingBindingSource.EndEdit()
+            Me.ListingTableAdapter.Update(Me.CarTrackerDataSet.Listing)
+        Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 

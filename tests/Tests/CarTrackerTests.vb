@@ -40,6 +40,17 @@ Public Class CarTrackerTests
         Return CType(form.ListingBindingSource.Current, DataRowView)
     End Function
 
+    ''' <summary>Adds a listing through the navigator and gives it colour, make, car type and the other values that must not be empty.</summary>
+    Private Shared Function AddListing(ByVal form As Main, ByVal ParamArray values() As Object) As DataRowView
+        form.BindingNavigatorAddNewItem.PerformClick()
+        Dim added As DataRowView = CType(form.ListingBindingSource.Current, DataRowView)
+        Dim fields() As String = {"ColorID", "MakeID", "CarTypeID", "DateSeen", "Year", "Price", "Cylinder", "HP", "URL"}
+        For i As Integer = 0 To fields.Length - 1
+            added(fields(i)) = values(i)
+        Next
+        Return added
+    End Function
+
     <Fact>
     Public Sub StartLoadsTheTablesAndTheComboBoxesShowNames()
         Dim form As Main = ShowMain()
@@ -73,13 +84,7 @@ Public Class CarTrackerTests
     <Fact>
     Public Sub AddAndSaveInsertsTheListingAndGivesItsID()
         Dim form As Main = ShowMain()
-        form.BindingNavigatorAddNewItem.PerformClick()
-        Dim added As DataRowView = CType(form.ListingBindingSource.Current, DataRowView)
-        Dim fields() As String = {"ColorID", "MakeID", "CarTypeID", "DateSeen", "Year", "Price", "Cylinder", "HP", "URL"}
-        Dim values() As Object = {4, 3, 3, New Date(2009, 7, 1), "2008", 12345.67D, 4S, 170S, "http://localhost/added"}
-        For i As Integer = 0 To fields.Length - 1
-            added(fields(i)) = values(i)
-        Next
+        Dim added As DataRowView = AddListing(form, 4, 3, 3, New Date(2009, 7, 1), "2008", 12345.67D, 4S, 170S, "http://localhost/added")
         form.ListingBindingNavigatorSaveItem.PerformClick()
         Dim saved As CarTrackerDataSet.ListingRow = CType(added.Row, CarTrackerDataSet.ListingRow)
         Assert.Equal(DataRowState.Unchanged, saved.RowState)
@@ -87,6 +92,52 @@ Public Class CarTrackerTests
         Assert.Equal("http://localhost/added", stored.URL)
         Assert.Equal(12345.67D, stored.Price)
         Assert.True(stored.IsNotesNull)
+    End Sub
+
+    <Fact>
+    Public Sub TwoListingsAddedTogetherSaveAfterTheNewestListingWasDeleted()
+        Dim newest As Integer = InsertListing("newest, deleted").ListingID
+        Dim adapter As New ListingTableAdapter
+        Dim table As CarTrackerDataSet.ListingDataTable = adapter.GetData()
+        table.FindByListingID(newest).Delete()
+        adapter.Update(table)
+        Dim form As Main = ShowMain()
+        Dim added As New List(Of DataRowView)
+        For Each url As String In {"http://localhost/first", "http://localhost/second"}
+            added.Add(AddListing(form, 2, 2, 2, New Date(2011, 5, 6), "2010", 7000D, 4S, 120S, url))
+        Next
+        form.ListingBindingNavigatorSaveItem.PerformClick()
+        Dim stored As List(Of CarTrackerDataSet.ListingRow) = Listings(adapter.GetData())
+        For Each view As DataRowView In added
+            Dim saved As CarTrackerDataSet.ListingRow = CType(view.Row, CarTrackerDataSet.ListingRow)
+            Assert.Equal(DataRowState.Unchanged, saved.RowState)
+            Assert.Equal(saved.URL, stored.Single(Function(r) r.ListingID = saved.ListingID).URL)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SavingAListingWithoutAColourShowsTheErrorAndKeepsTheListing()
+        Dim form As Main = ShowMain()
+        form.BindingNavigatorAddNewItem.PerformClick()
+        Dim added As DataRowView = CType(form.ListingBindingSource.Current, DataRowView)
+        added("URL") = "http://localhost/no-colour"
+        Dim shown As Integer = 0
+        Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each box As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().Where(Function(f) f IsNot form).ToList()
+                                        shown += 1
+                                        box.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            form.ListingBindingNavigatorSaveItem.PerformClick()
+        Finally
+            closer.Dispose()
+        End Try
+        Assert.Equal(1, shown)
+        Assert.Equal("http://localhost/no-colour", added("URL"))
+        Assert.DoesNotContain(Listings(New ListingTableAdapter().GetData()), Function(r) r.URL = "http://localhost/no-colour")
     End Sub
 
     <Fact>

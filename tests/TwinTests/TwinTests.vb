@@ -11,6 +11,8 @@ Public Class TwinTests
         Dim carType As CarTrackerDataSet.CarTypeRow = data.CarType.AddCarTypeRow("Hatchback", 3)
         Dim listing As CarTrackerDataSet.ListingRow = data.Listing.AddListingRow(color, make, carType, New Date(2007, 8, 9), "2003", 8200D, 4, 185, "http://localhost/saab", 21, 29, "turbo")
         Assert.Equal(color.ColorID, listing.ColorID)
+        ' A new listing's ID stays below zero until the database gives it one, so it never takes a stored listing's ID.
+        Assert.True(listing.ListingID < 0)
         Assert.Same(make, listing.MakeRow)
         Assert.Same(carType, listing.CarTypeRow)
         Assert.Equal({listing}, color.GetListingRows())
